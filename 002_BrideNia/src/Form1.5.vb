@@ -1,0 +1,613 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub btnRemoveBrideNia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveBrideNia.Click
+        On Error GoTo Error1
+        Dim answer As Integer
+        Dim tmpstr2 As String
+        Dim tmpstr1 As String
+        If boolRegistered = False Then
+            Dim Response As Integer
+            Response = MsgBox("Protecting AEGIS itself with a password is only available to our registered customers, which will unlock all of these features:" + vbNewLine + vbNewLine + " - Case Sensitive passwords" + vbNewLine + " - Customized password prompt windows" + vbNewLine + " - Personalized message and title on your prompt" + vbNewLine + " - Keep others out of AEGIS with a password" + vbNewLine + " - Additional security and anti-cracking options and mechanisms" + vbNewLine + " - & more..." + vbNewLine + vbNewLine + vbNewLine + "Would you like to visit our purchasing page on the web?", vbInformation + vbYesNo, "Unregistered Users:")
+            If Response = vbYes Then
+                System.Diagnostics.Process.Start(strWebBuy)
+                Exit Sub
+            Else
+                Exit Sub
+            End If
+        End If
+
+        txtBrideNiaword1.Text = StrConv(txtBrideNiaword1.Text, vbLowerCase)
+        txtBrideNiaword2.Text = StrConv(txtBrideNiaword2.Text, vbLowerCase)
+
+        If txtBrideNiaword1.Text = txtBrideNiaword2.Text And txtBrideNiaword1.Text <> "" Then
+            tmpstr1 = txtBrideNiaword1.Text
+            tmpstr1 = EncryptData(tmpstr1)
+            tmpstr2 = GetRegKeyValue("AEGIS", "Password")
+            If tmpstr1 = tmpstr2 Then
+                EditRegKey("AEGIS", "Password", "")
+                MsgBox("The password has been removed successfully from AEGIS Security Suite.", vbExclamation, "Success")
+                Exit Sub
+            Else
+                MsgBox("The password you have provided does not match the one on record, so the password was unable to be removed.", vbCritical, "Error")
+                Exit Sub
+            End If
+        Else
+            MsgBox("Passwords do not match.  Please correct them and try again.", vbCritical, "Error")
+            Exit Sub
+        End If
+Error1:
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+
+    End Sub
+
+    Private Sub btnDoneTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        tabAEGIS.SelectedIndex = 1
+    End Sub
+
+    Private Sub cmbProfileList_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProfileList.MouseHover
+        ToolTip.Text = "Profiles are stored whenever you put a password on a program"
+    End Sub
+
+    Private Sub cmbProfileList_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProfileList.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub cmbProfileList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProfileList.SelectedIndexChanged
+        On Error GoTo Error1
+        Dim answer As Integer
+        Dim MyColor As Color
+        Dim tmpstr As String
+        Dim tmpstr2 As String
+        Dim q As Integer
+
+        If cmbProfileList.SelectedIndex > 0 Then
+            txtEXEFilePath.Text = strFileName(cmbProfileList.SelectedIndex)
+            txtEXEFilePathRemove.Text = strFileName(cmbProfileList.SelectedIndex)
+            txtAttempts.Text = intFailAttemptsAllowed(cmbProfileList.SelectedIndex)
+            txtTimeout.Text = intTimeout(cmbProfileList.SelectedIndex)
+
+            MyColor = System.Drawing.Color.FromArgb(Int(strBGColor(cmbProfileList.SelectedIndex)))
+            picBGColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromArgb(Int(strButtonColor(cmbProfileList.SelectedIndex)))
+            picButtonColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromArgb(Int(strTextColor(cmbProfileList.SelectedIndex)))
+            picTextColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromArgb(Int(strPassBoxColor(cmbProfileList.SelectedIndex)))
+            PicPassboxColor.BackColor = MyColor
+
+            chkUseSystemColor.Checked = boolUseSystemDefaults(cmbProfileList.SelectedIndex)
+
+            txtWindowTitle.Text = strWindowTitle(cmbProfileList.SelectedIndex)
+            txtPromptText.Text = strPromptText(cmbProfileList.SelectedIndex)
+
+            If strTextCentering(cmbProfileList.SelectedIndex) = 0 Then
+                chkLeft.Checked = True
+                chkCenter.Checked = False
+                chkRight.Checked = False
+            ElseIf strTextCentering(cmbProfileList.SelectedIndex) = 1 Then
+                chkLeft.Checked = False
+                chkCenter.Checked = True
+                chkRight.Checked = False
+            ElseIf strTextCentering(cmbProfileList.SelectedIndex) = 2 Then
+                chkLeft.Checked = False
+                chkCenter.Checked = False
+                chkRight.Checked = True
+            End If
+
+            chkCaseSensitive.Checked = boolCaseSensitive(cmbProfileList.SelectedIndex)
+
+            If intNumTimeControlsUsed(cmbProfileList.SelectedIndex) > 0 Then
+                lstTimes.Items.Clear()
+                For q = 0 To intNumTimeControlsUsed(cmbProfileList.SelectedIndex) - 1
+                    If q = 0 Then
+                        tmpstr = strTimeControlX(cmbProfileList.SelectedIndex).Substring(0, 16)
+                    Else
+                        tmpstr = strTimeControlX(cmbProfileList.SelectedIndex).Substring(q * 16, 16)
+                    End If
+                    tmpstr2 = tmpstr.Substring(0, 5) + " " + tmpstr.Substring(5, 2) + " to " + tmpstr.Substring(8, 5) + " " + tmpstr.Substring(13, 2)
+                    If tmpstr.Substring(tmpstr.Length - 1, 1) = 0 Then
+                        tmpstr2 = tmpstr2 + " - Run w/ no password."
+                    ElseIf tmpstr.Substring(tmpstr.Length - 1, 1) = 2 Then
+                        tmpstr2 = tmpstr2 + " - Run w/ password prompt."
+                    ElseIf tmpstr.Substring(tmpstr.Length - 1, 1) = 1 Then
+                        tmpstr2 = tmpstr2 + " - Do not allow to run."
+                    End If
+                    tmpstr2 = tmpstr2 + "                                                                                                                                                    " + tmpstr
+                    lstTimes.Items.Add(tmpstr2)
+                Next
+            Else
+                lstTimes.Items.Clear()
+            End If
+        Else
+            txtEXEFilePath.Text = ""
+            txtEXEFilePathRemove.Text = ""
+            txtAttempts.Text = "3"
+            txtTimeout.Text = "3"
+
+            MyColor = System.Drawing.Color.FromName("Control")
+            picBGColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromName("Control")
+            picButtonColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromName("Black")
+            picTextColor.BackColor = MyColor
+
+            MyColor = System.Drawing.Color.FromName("Control")
+            PicPassboxColor.BackColor = MyColor
+
+            chkUseSystemColor.Checked = True
+
+            txtWindowTitle.Text = "AEGIS Security Prompt"
+            txtPromptText.Text = "Enter Password or Digital Pass Code to continue."
+
+            chkLeft.Checked = False
+            chkCenter.Checked = True
+            chkRight.Checked = False
+
+            chkCaseSensitive.Checked = False
+        End If
+
+        Exit Sub
+Error1:
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
+    Private Sub txtNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "If you are using a number code, enter it in here"
+    End Sub
+
+    Private Sub txtNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+
+    End Sub
+
+    Private Sub btnDoneOther_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        tabAEGIS.SelectedIndex = 1
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        MsgBox(Me.picButtonColor.BackColor.ToArgb)
+        picBGColor.BackColor = System.Drawing.Color.FromArgb(picButtonColor.BackColor.ToArgb())
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        Dim q As Integer
+        If strTimeInfo(0) IsNot Nothing Then
+            ListBox1.Items.Clear()
+            For q = 0 To UBound(strTimeInfo, 1)
+                ListBox1.Items.Add(strTimeInfo(q))
+            Next
+        Else
+            ListBox1.Items.Clear()
+        End If
+    End Sub
+
+    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
+        On Error GoTo Error1
+        Dim answer As Integer
+
+        If lstTimes.Items.Count = 0 Then Exit Sub
+
+        If lstTimes.SelectedIndex >= 0 Then
+            lstTimes.Items.Remove(lstTimes.SelectedItem)
+
+            If lstTimes.Items.Count = 1 Then lstTimes.SelectedIndex = 0
+
+        End If
+
+        Exit Sub
+Error1:
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
+    Private Sub lstTimes_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTimes.MouseHover
+        ToolTip.Text = "All of the time operations you have added will appear in this listing"
+    End Sub
+
+    Private Sub lstTimes_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTimes.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub lstTimes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTimes.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        lstTimes.Items.Remove(lstTimes.SelectedItem)
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TextBox3.Text = DecryptData(TextBox2.Text)
+    End Sub
+
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If boolRegistered = False Then
+            If intClicks > 10 Then
+                Form2.ShowDialog()
+            End If
+        ElseIf boolRegistered = True Then
+            Form2.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub btnChooseEXE_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChooseEXE.MouseHover
+        ToolTip.Text = "Select a program file (.exe) to password protect"
+    End Sub
+
+    Private Sub btnChooseEXE_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChooseEXE.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub txtEXEFilePath_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "This should point to the path of the executable file"
+    End Sub
+
+    Private Sub txtEXEFilePath_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub Button28_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Dim strEXEFilePath As String = Me.txtEXEFilePathRemove.Text
+        Dim strEXEFilePath2 As String
+        Dim draggedFiles As String
+        Dim bytReadAll As Byte()
+        Dim info As IO.FileInfo
+        Dim infoExe As IO.FileInfo
+        Dim intEXEFileLen As Long
+        Dim IOS As IO.FileStream
+        Dim lngEXEFileLenOrig As Long
+        Dim lngOffset As Long
+        Dim lngLenAllStoredInfo As Long
+        Dim lngStartLocationStoredInfo As Long
+        Dim lngStartLocationNullEXE As Long
+        Dim strAllStoredInfo As String
+        Dim lngLenNullEXE As Long
+        Dim strEncrTimeInfo As String
+        Dim strEncrUserPass As String
+        Dim strEncrNumCode As String
+        Dim lngNumCode As Long
+        Dim lngNumPass As Long
+        Dim lngTimeInfo As Long
+        Dim strUserInputInfo As String
+        Dim boolProceed As Boolean
+        Dim boolPassChecked As Boolean
+        Dim strExeLocForHeader As String
+        Dim strExeLocForHeaderDir As String
+        Dim strStartupDir As String
+        Dim strTempExeLoc As String
+        Dim strUserInputPass As String
+        Dim strUserInputNumCode As String
+
+        strUserInputPass = Me.txtPasswordRemove1.Text
+        strUserInputNumCode = Me.txtNumCodeRemove.Text
+
+        On Error GoTo Error1
+
+        'Input Validation
+        If Me.txtNumCodeRemove.Text <> "" And IsNumeric(Me.txtNumCodeRemove.Text) = False Then
+            MsgBox("The Number Code must be made up of numbers only!", vbOKOnly + vbExclamation, "Error")
+            txtNumCodeRemove.Text = ""
+            Exit Sub
+        End If
+
+        If IO.File.Exists(strEXEFilePath) = False Then
+            MsgBox("File not found, or other error.", vbOKOnly + vbCritical, "Error")
+            Exit Sub
+        End If
+
+        'If both boxes are not the same...
+        If LCase(Me.txtPasswordRemove1.Text) <> LCase(Me.txtPasswordRemove2.Text) Then
+            MsgBox("Passwords do not match!", vbOKOnly + vbCritical, "Error:")
+            Exit Sub
+        End If
+
+        'Get File Size - Amount Stored in Physical HDD
+        info = New IO.FileInfo(strEXEFilePath)
+        lngEXEFileLenOrig = info.Length
+
+        If lngEXEFileLenOrig = 0 Then
+            MsgBox("This file appears to be empty.  To remove a password from a program, you must first locate a password protected .exe.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        'Get Size of EXE - Within the Program Itself
+        info = New IO.FileInfo(strEXEFilePath)
+        IOS = info.OpenRead()
+        intEXEFileLen = IOS.Length
+        ReDim bytReadAll(0 To (intEXEFileLen - 1))
+        IOS.Read(bytReadAll, 0, intEXEFileLen)
+        IOS.Close()
+
+        'Check for header - JC33
+        draggedFiles = Chr(bytReadAll(lngEXEFileLenOrig - 4)) & Chr(bytReadAll(lngEXEFileLenOrig - 3)) & Chr(bytReadAll(lngEXEFileLenOrig - 2)) & Chr(bytReadAll(lngEXEFileLenOrig - 1))
+        'Make sure it's protected
+        If draggedFiles <> "JC33" Then
+            MsgBox("This file does not appear to be protected yet.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        'Get Last Portion of bytes
+        strAllStoredInfo = ""
+        For lngOffset = lngEXEFileLenOrig - 136 To lngEXEFileLenOrig - 1
+            strAllStoredInfo = strAllStoredInfo & Chr(bytReadAll(lngOffset))
+        Next
+        lngStartLocationNullEXE = strAllStoredInfo.Substring(strAllStoredInfo.Length - 24, 20)
+        lngStartLocationStoredInfo = strAllStoredInfo.Substring(strAllStoredInfo.Length - 44, 20)
+        lngLenAllStoredInfo = strAllStoredInfo.Substring(strAllStoredInfo.Length - 54, 10)
+        lngLenNullEXE = strAllStoredInfo.Substring(strAllStoredInfo.Length - 64, 10)
+        strEncrUserPass = DecryptData(strAllStoredInfo.Substring(strAllStoredInfo.Length - 88, 24))
+        strEncrNumCode = DecryptData(strAllStoredInfo.Substring(strAllStoredInfo.Length - 112, 24))
+        strEncrTimeInfo = DecryptData(strAllStoredInfo.Substring(strAllStoredInfo.Length - 136, 24))
+
+        lngNumPass = strEncrUserPass
+        lngNumCode = strEncrNumCode
+        lngTimeInfo = strEncrTimeInfo
+
+        'Get User Input Info
+        strUserInputInfo = ""
+        For lngOffset = lngEXEFileLenOrig - (136 + lngStartLocationNullEXE) To (lngEXEFileLenOrig - 136 - 1)
+            strUserInputInfo = strUserInputInfo & Chr(bytReadAll(lngOffset))
+        Next
+        strUserInputInfo = DecryptData(strUserInputInfo)
+
+        'Parse User Input Info
+        Dim UIInfo() As String = strUserInputInfo.Split(New String() {"*?*"}, _
+         StringSplitOptions.RemoveEmptyEntries)
+
+        'Compilation of Information
+        strUserInputInfo = Nothing
+        For Each fi As String In UIInfo
+            strUserInputInfo = strUserInputInfo & fi & vbNewLine
+        Next
+
+        strExeLocForHeader = UIInfo(17)
+        strExeLocForHeaderDir = UIInfo(16)
+
+        strExeLocForHeader = DecryptData(strExeLocForHeader)
+        strExeLocForHeaderDir = DecryptData(strExeLocForHeaderDir)
+
+        boolProceed = False
+
+        'Validate Password
+        If strExeLocForHeaderDir = "None" And strUserInputNumCode <> "" Then
+            boolProceed = False
+            MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        If strExeLocForHeader = "None" And strUserInputPass <> "" Then
+            boolProceed = False
+            MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        If strExeLocForHeaderDir = "None" And strExeLocForHeader = "None" Then boolProceed = True
+
+        If strExeLocForHeaderDir <> "None" Then
+            'Check if User Input is same
+            If LCase(strUserInputNumCode) = LCase(strExeLocForHeaderDir) Then
+                boolProceed = True
+            Else
+                boolProceed = False
+                MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
+                Exit Sub
+            End If
+        End If
+
+        If strExeLocForHeader <> "None" Then
+            'Check if User Input is same
+            If LCase(strExeLocForHeader) = LCase(strUserInputPass) Then
+                boolProceed = True
+            Else
+                boolProceed = False
+                MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
+                Exit Sub
+            End If
+        End If
+
+        If boolProceed = False Then
+            MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        boolPassChecked = True
+
+        strEXEFilePath2 = Application.ExecutablePath
+        strStartupDir = Application.StartupPath
+        If strStartupDir.Substring(strStartupDir.Length - 1, 1) <> "\" Then strStartupDir = strStartupDir & "\"
+        strTempExeLoc = strStartupDir & "temppassremove.exe"
+
+        If IO.File.Exists(strTempExeLoc) = False Then
+        Else
+            IO.File.Delete(strTempExeLoc)
+        End If
+
+        infoExe = New IO.FileInfo(strEXEFilePath2)
+        IOS = info.OpenRead()
+        lngEXEFileLenOrig = IOS.Length
+        ReDim bytReadAll(0 To (intEXEFileLen - 1))
+        IOS.Read(bytReadAll, 0, lngEXEFileLenOrig)
+        IOS.Close()
+
+        Dim bytFinal As Byte()
+        ReDim bytFinal(0 To (lngStartLocationStoredInfo - 1))
+        lngOffset = 0
+        For lngOffset = 0 To ((lngStartLocationStoredInfo - 1))
+            bytFinal(lngOffset) = bytReadAll(lngLenAllStoredInfo + lngOffset)
+        Next
+
+        bytFinal(0) = Asc("M")
+        bytFinal(1) = Asc("Z")
+
+        My.Computer.FileSystem.WriteAllBytes(strTempExeLoc, bytFinal, True)
+
+        'EXE: Create EXE2 / EXE: .Delete .temp / EXE2: Rename to EXE / EXE: Copy file over
+
+        Delay(0.1)
+        My.Computer.FileSystem.RenameFile(strEXEFilePath, System.IO.Path.GetFileName(strEXEFilePath & ".temp"))
+        Delay(0.1)
+        My.Computer.FileSystem.RenameFile(strTempExeLoc, System.IO.Path.GetFileName(strEXEFilePath))
+        Delay(0.1)
+        IO.File.Move(strStartupDir & System.IO.Path.GetFileName(strEXEFilePath), strEXEFilePath)
+        Delay(0.1)
+        IO.File.Delete(strEXEFilePath & ".temp")
+        Delay(0.1)
+
+        MsgBox("Success!" + vbNewLine + vbNewLine + "The password and/or numerical code has been removed.", vbOKOnly + vbExclamation, "Success!")
+
+        Exit Sub
+Error1:
+        Dim answer As Integer
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Or boolPassChecked = False Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        On Error GoTo Error1
+
+        OpenFileDialog1.ShowDialog()
+        txtEXEFilePath.Text = OpenFileDialog1.FileName
+        txtEXEFilePathRemove.Text = OpenFileDialog1.FileName
+        Dim tmpEXEFile As String = txtEXEFilePath.Text
+
+        Exit Sub
+Error1:
+        Dim answer As Integer
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub rbPassPrompt_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Choosing 'Password Prompt' will place *only* a password onto the program file"
+    End Sub
+
+    Private Sub rbPassPrompt_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub rbNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Choosing 'Numerical Code' will place *only* a number code onto the program file"
+    End Sub
+
+    Private Sub rbNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub rbBoth_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "'Use Both' will double the security prompts: both a password screen and number code"
+    End Sub
+
+    Private Sub rbBoth_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub rbNeither_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "'Use Neither' causes neither a password nor a number code prompt to come up"
+    End Sub
+
+    Private Sub rbNeither_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub btn1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.MouseHover
+        ToolTip.Text = "Add a 1 to your current number code"
+    End Sub
+
+    Private Sub btn1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub btn2_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.MouseHover
+        ToolTip.Text = "Add a 2 to your current number code"
+    End Sub
+
+    Private Sub btn2_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub btn3_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.MouseHover
+        ToolTip.Text = "Add a 3 to your current number code"
+    End Sub
+
+    Private Sub btn3_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub btn4_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.MouseHover
+        ToolTip.Text = "Add a 4 to your current number code"
+    End Sub
+
+    Private Sub btn4_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn4.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+    Private Sub chkBackup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBackup.CheckedChanged
+
+    End Sub
+
+    Private Sub chkBackup_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBackup.MouseHover
+        ToolTip.Text = "Recommended at first: leaves a backup of the .exe file in its folder"
+    End Sub
+
+    Private Sub btnDonePassword_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDonePassword.MouseHover
+        ToolTip.Text = "Click here to put the password on (first check time control & other options)"
+    End Sub
+
+    Private Sub btnDonePassword_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDonePassword.MouseLeave
+        ToolTip.Text = "Hover over an item for more information"
+    End Sub
+
+End Class
