@@ -51,7 +51,7 @@ Partial Public Class Form1
 
             'Now the version # is in the format X.YYYY (e.g. 1.0001 and not 1, 2, 3, etc.)
 
-            If intVersion > intVersion2 Then 'current version higher than web version
+            If intVersion2 > intVersion Then 'web version higher than current version
                 Dim intMsgBoxAnwser1 As Integer
                 intMsgBoxAnwser1 = MsgBox("Good news!" & vbCr & vbCrLf & _
                                     "There is a newer version of this software available for download.  " & _
