@@ -48,7 +48,7 @@ Err_Handler:
     ''' Each mode handler sets every keypad and password control, so switching modes never leaves a
     ''' control from the last mode enabled.
     ''' </summary>
-    Private Sub rbPassPrompt_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbPassPrompt_CheckedChanged(sender As Object, e As EventArgs) Handles rbPassPrompt.CheckedChanged
         btn1.Enabled = False
         btn2.Enabled = False
         btn3.Enabled = False
@@ -68,7 +68,7 @@ Err_Handler:
     ''' <summary>
     ''' Numeric code mode enables the keypad and code box and disables both password boxes.
     ''' </summary>
-    Private Sub rbNumCode_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbNumCode_CheckedChanged(sender As Object, e As EventArgs) Handles rbNumCode.CheckedChanged
         btn1.Enabled = True
         btn2.Enabled = True
         btn3.Enabled = True
@@ -88,7 +88,7 @@ Err_Handler:
     ''' <summary>
     ''' Both mode enables the password boxes and the keypad together.
     ''' </summary>
-    Private Sub rbBoth_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbBoth_CheckedChanged(sender As Object, e As EventArgs) Handles rbBoth.CheckedChanged
         btn1.Enabled = True
         btn2.Enabled = True
         btn3.Enabled = True
@@ -108,7 +108,7 @@ Err_Handler:
     ''' <summary>
     ''' Neither mode disables every entry control.
     ''' </summary>
-    Private Sub rbNeither_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbNeither_CheckedChanged(sender As Object, e As EventArgs) Handles rbNeither.CheckedChanged
         btn1.Enabled = False
         btn2.Enabled = False
         btn3.Enabled = False
@@ -125,7 +125,7 @@ Err_Handler:
         btnBackspace.Enabled = False
     End Sub
 
-    Private Sub txtNumCode_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtNumCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumCode.KeyPress
         Dim strOnly As String = "0123456789"
         ' Asc 8 is Backspace. Letting it through keeps deletion working while every other
         ' non-digit key is swallowed.
@@ -134,7 +134,7 @@ Err_Handler:
         End If
     End Sub
 
-    Private Sub txtPassword1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtPassword1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPassword1.KeyPress
         ' Space and the double quote are not in the allowed set, so they can never be typed into
         ' the password.
         Dim strOnly As String = "0123456789abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ`~!@#$%^&*()-_=+\|[{]};:',<.>/?"
@@ -143,11 +143,11 @@ Err_Handler:
         End If
     End Sub
 
-    Private Sub txtPassword1_MouseHover(sender As Object, e As EventArgs)
+    Private Sub txtPassword1_MouseHover(sender As Object, e As EventArgs) Handles txtPassword1.MouseHover
         ToolTip.Text = "Type the password you wish to use, which will be placed onto the chosen program "
     End Sub
 
-    Private Sub txtPassword1_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub txtPassword1_MouseLeave(sender As Object, e As EventArgs) Handles txtPassword1.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -194,7 +194,7 @@ Err_Handler:
         txtNumCode.Text = txtNumCode.Text & "0"
     End Sub
 
-    Private Sub btnBackspace_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackspace_Click(sender As Object, e As EventArgs) Handles btnBackspace.Click
         On Error GoTo Err_Handler
         Dim intStartPosition As Integer
         Dim intMe As Integer
@@ -312,7 +312,7 @@ Err_Handler:
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim strEncrypt As String = EncryptData(TextBox1.Text)
         Dim strDecrypt As String = DecryptData(strEncrypt)
 
@@ -322,12 +322,12 @@ Err_Handler:
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
     End Sub
     Private Sub Button4_Click_1(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         MsgBox(DateTime.Now.Hour.ToString + vbCrLf + DateTime.Now.Minute.ToString)
 
         Dim I As Integer
@@ -341,7 +341,7 @@ Err_Handler:
     Dim intClicks As Long = 0
     Dim boolEndOnce As Boolean = False
 
-    Private Sub chkLeft_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkLeft_CheckedChanged(sender As Object, e As EventArgs) Handles chkLeft.CheckedChanged
         ' These three boxes act as one radio group. Disabling the checked box stops it from being
         ' unchecked, so exactly one alignment stays chosen.
         If chkLeft.Checked = True Then
@@ -355,7 +355,7 @@ Err_Handler:
             txtPromptText.TextAlign = HorizontalAlignment.Left
         End If
     End Sub
-    Private Sub chkCenter_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkCenter_CheckedChanged(sender As Object, e As EventArgs) Handles chkCenter.CheckedChanged
         If chkCenter.Checked = True Then
             chkRight.Checked = False
             chkLeft.Checked = False
@@ -365,7 +365,7 @@ Err_Handler:
             txtPromptText.TextAlign = HorizontalAlignment.Center
         End If
     End Sub
-    Private Sub chkRight_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkRight_CheckedChanged(sender As Object, e As EventArgs) Handles chkRight.CheckedChanged
         If chkRight.Checked = True Then
             chkLeft.Checked = False
             chkCenter.Checked = False
@@ -376,7 +376,7 @@ Err_Handler:
         End If
     End Sub
 
-    Private Sub chkUseSystemColor_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkUseSystemColor_CheckedChanged(sender As Object, e As EventArgs) Handles chkUseSystemColor.CheckedChanged
         ' With system colors on, the color swatches are disabled and their labels greyed, so
         ' custom colors cannot be picked.
         If chkUseSystemColor.Checked = True Then
@@ -402,7 +402,7 @@ Err_Handler:
 
     End Sub
 
-    Private Sub picBGColor_Click(sender As Object, e As EventArgs)
+    Private Sub picBGColor_Click(sender As Object, e As EventArgs) Handles picBGColor.Click
         ' The dialog opens on the swatch's current color. A cancelled dialog keeps that color, so
         ' the swatch stays unchanged.
         ColorDialog1.Color = picBGColor.BackColor
@@ -410,19 +410,19 @@ Err_Handler:
         picBGColor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub picTextColor_Click(sender As Object, e As EventArgs)
+    Private Sub picTextColor_Click(sender As Object, e As EventArgs) Handles picTextColor.Click
         ColorDialog1.Color = picTextColor.BackColor
         ColorDialog1.ShowDialog()
         picTextColor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub picButtonColor_Click(sender As Object, e As EventArgs)
+    Private Sub picButtonColor_Click(sender As Object, e As EventArgs) Handles picButtonColor.Click
         ColorDialog1.Color = picButtonColor.BackColor
         ColorDialog1.ShowDialog()
         picButtonColor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub PicPassboxColor_Click(sender As Object, e As EventArgs)
+    Private Sub PicPassboxColor_Click(sender As Object, e As EventArgs) Handles PicPassboxColor.Click
         ColorDialog1.Color = PicPassboxColor.BackColor
         ColorDialog1.ShowDialog()
         PicPassboxColor.BackColor = ColorDialog1.Color

@@ -49,7 +49,7 @@ Error1:
 
     End Sub
 
-    Private Sub btnDoneTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoneTime.Click
         tabAEGIS.SelectedIndex = 1
     End Sub
 
@@ -170,11 +170,11 @@ Error1:
         End If
     End Sub
 
-    Private Sub txtNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumCode.MouseHover
         ToolTip.Text = "If you are using a number code, enter it in here"
     End Sub
 
-    Private Sub txtNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumCode.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -182,7 +182,7 @@ Error1:
 
     End Sub
 
-    Private Sub btnDoneOther_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneOther_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoneOther.Click
         tabAEGIS.SelectedIndex = 1
     End Sub
 
@@ -246,11 +246,11 @@ Error1:
         lstTimes.Items.Remove(lstTimes.SelectedItem)
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         TextBox3.Text = DecryptData(TextBox2.Text)
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         If boolRegistered = False Then
             If intClicks > 10 Then
                 Form2.ShowDialog()
@@ -268,11 +268,11 @@ Error1:
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtEXEFilePath_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEXEFilePath_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEXEFilePath.MouseHover
         ToolTip.Text = "This should point to the path of the executable file"
     End Sub
 
-    Private Sub txtEXEFilePath_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEXEFilePath_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEXEFilePath.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -527,38 +527,38 @@ Error1:
         End If
     End Sub
 
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
     End Sub
 
-    Private Sub rbPassPrompt_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbPassPrompt_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPassPrompt.MouseHover
         ToolTip.Text = "Choosing 'Password Prompt' will place *only* a password onto the program file"
     End Sub
 
-    Private Sub rbPassPrompt_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbPassPrompt_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPassPrompt.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub rbNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbNumCode_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNumCode.MouseHover
         ToolTip.Text = "Choosing 'Numerical Code' will place *only* a number code onto the program file"
     End Sub
 
-    Private Sub rbNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbNumCode_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNumCode.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub rbBoth_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbBoth_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBoth.MouseHover
         ToolTip.Text = "'Use Both' will double the security prompts: both a password screen and number code"
     End Sub
 
-    Private Sub rbBoth_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbBoth_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBoth.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub rbNeither_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbNeither_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNeither.MouseHover
         ToolTip.Text = "'Use Neither' causes neither a password nor a number code prompt to come up"
     End Sub
 
-    Private Sub rbNeither_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbNeither_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNeither.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 

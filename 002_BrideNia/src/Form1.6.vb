@@ -11,11 +11,11 @@ Partial Public Class Form1
     ''' Each MouseHover handler in this form writes its help line to ToolTip, and each MouseLeave
     ''' puts back the default line. Keep the default text the same in all of them.
     ''' </summary>
-    Private Sub btnBackspace_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBackspace_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackspace.MouseHover
         ToolTip.Text = "Delete the last character of your number code"
     End Sub
 
-    Private Sub btnBackspace_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBackspace_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBackspace.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
     Private Sub chkBackup_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBackup.MouseLeave
@@ -69,11 +69,11 @@ Partial Public Class Form1
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtPassword2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPassword2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword2.MouseHover
         ToolTip.Text = "Confirm: repeat the password you typed above, exactly as before"
     End Sub
 
-    Private Sub txtPassword2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPassword2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword2.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -161,15 +161,15 @@ Partial Public Class Form1
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub rbRunNoPass_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbRunNoPass_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbRunNoPass.CheckedChanged
 
     End Sub
 
-    Private Sub rbRunNoPass_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbRunNoPass_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbRunNoPass.MouseHover
         ToolTip.Text = "Whenever the program is run between these two hours, it will run smoothly with no prompts"
     End Sub
 
-    Private Sub rbRunNoPass_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbRunNoPass_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbRunNoPass.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -189,43 +189,43 @@ Partial Public Class Form1
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub btnDoneTime_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneTime_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDoneTime.MouseHover
         ToolTip.Text = "When you have added all your time operations, click here"
     End Sub
 
-    Private Sub btnDoneTime_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneTime_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDoneTime.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub picBGColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picBGColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles picBGColor.MouseHover
         ToolTip.Text = "The background color of the password prompt, if you are not using the default"
     End Sub
 
-    Private Sub picBGColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picBGColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picBGColor.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub picTextColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picTextColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles picTextColor.MouseHover
         ToolTip.Text = "The color of the text on the password prompt, if you are not using the default"
     End Sub
 
-    Private Sub picTextColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picTextColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picTextColor.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub picButtonColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picButtonColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles picButtonColor.MouseHover
         ToolTip.Text = "The color of the buttons on the password prompt, if you are not using the default"
     End Sub
 
-    Private Sub picButtonColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub picButtonColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picButtonColor.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub PicPassboxColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicPassboxColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicPassboxColor.MouseHover
         ToolTip.Text = "The color of the password box, if you are not using system defaults"
     End Sub
 
-    Private Sub PicPassboxColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PicPassboxColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicPassboxColor.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -237,87 +237,87 @@ Partial Public Class Form1
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtAttempts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAttempts_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAttempts.MouseHover
         ToolTip.Text = "Maximum failed attempts allowed at the password prompt before the program shuts down"
     End Sub
 
-    Private Sub txtAttempts_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAttempts_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAttempts.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub chkUseSystemColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkUseSystemColor_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseSystemColor.MouseHover
         ToolTip.Text = "Using the default system color will show the password prompt in the same color/s as windows"
     End Sub
 
-    Private Sub chkUseSystemColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkUseSystemColor_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseSystemColor.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtWindowTitle_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWindowTitle_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWindowTitle.MouseHover
         ToolTip.Text = "Type in the title of the password prompt's window here"
     End Sub
 
-    Private Sub txtWindowTitle_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWindowTitle_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWindowTitle.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtWindowTitle_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtWindowTitle_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWindowTitle.TextChanged
 
     End Sub
 
-    Private Sub txtPromptText_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPromptText_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPromptText.MouseHover
         ToolTip.Text = "The text on the password prompt -- this can be a few lines long"
     End Sub
 
-    Private Sub txtPromptText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPromptText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPromptText.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub txtPromptText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPromptText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPromptText.TextChanged
 
     End Sub
 
-    Private Sub chkLeft_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkLeft_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLeft.MouseHover
         ToolTip.Text = "Left align the text on the password prompt"
     End Sub
 
-    Private Sub chkLeft_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkLeft_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkLeft.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub chkCenter_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCenter_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCenter.MouseHover
         ToolTip.Text = "Center the text on the password prompt screen"
     End Sub
 
-    Private Sub chkCenter_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCenter_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCenter.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub chkRight_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkRight_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRight.MouseHover
         ToolTip.Text = "Right align the text on the password prompt"
     End Sub
 
-    Private Sub chkRight_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkRight_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRight.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub chkCaseSensitive_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCaseSensitive_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCaseSensitive.CheckedChanged
 
     End Sub
 
-    Private Sub chkCaseSensitive_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCaseSensitive_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCaseSensitive.MouseHover
         ToolTip.Text = "Case sensitive passwords must be entered exactly (ie: love&peace will not work for LoVe&PeAcE)"
     End Sub
 
-    Private Sub chkCaseSensitive_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCaseSensitive_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCaseSensitive.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub btnDoneOther_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneOther_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDoneOther.MouseHover
         ToolTip.Text = "When you have edited these options, click here to return to the add 'New Password' tab"
     End Sub
 
-    Private Sub btnDoneOther_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDoneOther_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDoneOther.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -716,7 +716,7 @@ ErrHandler:
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub PictureBox9_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub PictureBox9_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox9.MouseClick
         ' Only right-button clicks add to intClicks; the count is not reset here.
         If e.Button = Windows.Forms.MouseButtons.Right Then
             intClicks += 1
@@ -724,10 +724,10 @@ ErrHandler:
             'do nothing
         End If
     End Sub
-    Private Sub PictureBox9_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseHover
         ToolTip.Text = "Click here to register this software"
     End Sub
-    Private Sub PictureBox9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -783,15 +783,15 @@ ErrHandler:
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
 
     End Sub
 
-    Private Sub PictureBox5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.MouseHover
         ToolTip.Text = "This tab has extra security measures, plus custom window styles for the password prompt"
     End Sub
 
-    Private Sub PictureBox5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
@@ -819,11 +819,11 @@ ErrHandler:
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
-    Private Sub PictureBox7_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox7.MouseHover
         ToolTip.Text = "This is the tab that actually adds the password onto the chosen program file"
     End Sub
 
-    Private Sub PictureBox7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox7.MouseLeave
         ToolTip.Text = "Hover over an item for more information"
     End Sub
 
