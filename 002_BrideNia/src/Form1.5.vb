@@ -508,6 +508,144 @@ Error1:
         End If
     End Sub
 
+    Private Sub btnDonePassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDonePassword.Click
+        Dim strEXEFilePath As String = Me.txtEXEFilePath.Text
+        Dim bytOriginal As Byte()
+        Dim bytInfo As Byte()
+        Dim bytTrailer As Byte()
+        Dim bytFinal As Byte()
+        Dim strUserInputNumCode As String = "None"
+        Dim strUserInputPass As String = "None"
+        Dim strTimeControl As String = ""
+        Dim strFileBackup As String = ""
+        Dim strTextCenteringNow As String = "1"
+        Dim strUserInputInfo As String
+        Dim strAllStoredInfo As String
+        Dim strNumber As String
+        Dim answer As Integer
+        Dim q As Integer
+
+        On Error GoTo Error1
+
+        'Input Validation
+        If IO.File.Exists(strEXEFilePath) = False Then
+            MsgBox("File not found, or other error.", vbOKOnly + vbCritical, "Error")
+            Exit Sub
+        End If
+
+        If New IO.FileInfo(strEXEFilePath).Length = 0 Then
+            MsgBox("This file appears to be empty.  To put a password on a program, you must first locate its .exe.", vbOKOnly + vbCritical, "Error Notice:")
+            Exit Sub
+        End If
+
+        If rbNumCode.Checked = True Or rbBoth.Checked = True Then
+            If Me.txtNumCode.Text = "" Or Me.txtNumCode.Text Like "*[!0-9]*" Then
+                MsgBox("The Number Code must be made up of numbers only!", vbOKOnly + vbExclamation, "Error")
+                Exit Sub
+            End If
+            strUserInputNumCode = Me.txtNumCode.Text
+        End If
+
+        If rbPassPrompt.Checked = True Or rbBoth.Checked = True Then
+            'If both boxes are not the same...
+            If LCase(Me.txtPassword1.Text) <> LCase(Me.txtPassword2.Text) Or Me.txtPassword1.Text = "" Then
+                MsgBox("Passwords do not match!", vbOKOnly + vbCritical, "Error:")
+                Exit Sub
+            End If
+            strUserInputPass = Me.txtPassword1.Text
+        End If
+
+        'Each time rule ends with its 16-character slot
+        For q = 0 To lstTimes.Items.Count - 1
+            strTimeControl = strTimeControl & lstTimes.Items(q).ToString.Substring(lstTimes.Items(q).ToString.Length - 16, 16)
+        Next
+        If chkLeft.Checked = True Then strTextCenteringNow = "0"
+        If chkRight.Checked = True Then strTextCenteringNow = "2"
+
+        If chkBackup.Checked = True Then
+            strFileBackup = strEXEFilePath & ".backup"
+            IO.File.Copy(strEXEFilePath, strFileBackup, True)
+        End If
+
+        'User Input Info: no field may be empty, because Button22 drops empty entries
+        strUserInputInfo = String.Join("*?*", New String() {IIf(txtWindowTitle.Text = "", "None", txtWindowTitle.Text), _
+            IIf(txtPromptText.Text = "", "None", txtPromptText.Text), Str(picBGColor.BackColor.ToArgb).Replace(" ", ""), _
+            Str(picButtonColor.BackColor.ToArgb).Replace(" ", ""), Str(picTextColor.BackColor.ToArgb).Replace(" ", ""), _
+            Str(PicPassboxColor.BackColor.ToArgb).Replace(" ", ""), IIf(chkUseSystemColor.Checked, "1", "0"), strTextCenteringNow, _
+            IIf(chkCaseSensitive.Checked, "1", "0"), Val(txtAttempts.Text).ToString, Val(txtTimeout.Text).ToString, _
+            lstTimes.Items.Count.ToString, IIf(strTimeControl = "", "None", strTimeControl), strEXEFilePath, _
+            IIf(strFileBackup = "", "None", strFileBackup), intVersion.ToString, _
+            EncryptData(strUserInputNumCode), EncryptData(strUserInputPass)})
+        bytInfo = System.Text.Encoding.ASCII.GetBytes(EncryptData(strUserInputInfo))
+
+        bytOriginal = IO.File.ReadAllBytes(strEXEFilePath)
+        bytOriginal(0) = 0
+        bytOriginal(1) = 0
+
+        'Trailer: time info, number code and password numbers, then the lengths and locations, then JC33
+        strAllStoredInfo = EncryptData(lstTimes.Items.Count.ToString) & EncryptData(IIf(strUserInputNumCode = "None", "0", "1")) & _
+            EncryptData(IIf(strUserInputPass = "None", "0", "1"))
+        strNumber = Format(0, "0000000000") & Format(0, "0000000000") & Format(bytOriginal.Length, "00000000000000000000") & _
+            Format(bytInfo.Length, "00000000000000000000")
+        bytTrailer = System.Text.Encoding.ASCII.GetBytes(strAllStoredInfo & strNumber & "JC33")
+
+        ReDim bytFinal(0 To bytOriginal.Length + bytInfo.Length + bytTrailer.Length - 1)
+        bytOriginal.CopyTo(bytFinal, 0)
+        bytInfo.CopyTo(bytFinal, bytOriginal.Length)
+        bytTrailer.CopyTo(bytFinal, bytOriginal.Length + bytInfo.Length)
+        IO.File.WriteAllBytes(strEXEFilePath, bytFinal)
+
+        'Save the profile
+        intNumProfiles = intNumProfiles + 1
+        ReDim Preserve intNumTimeControlsUsed(intNumProfiles), strBGColor(intNumProfiles), strButtonColor(intNumProfiles), boolCaseSensitive(intNumProfiles), intFailAttemptsAllowed(intNumProfiles), strFileName(intNumProfiles), strFileNameBackup(intNumProfiles), strPassBoxColor(intNumProfiles), strPromptText(intNumProfiles), strTextCentering(intNumProfiles), strTextColor(intNumProfiles), intTimeout(intNumProfiles), boolUseSystemDefaults(intNumProfiles), strWindowTitle(intNumProfiles), strTimeControlX(intNumProfiles)
+        Dim UIInfo() As String = strUserInputInfo.Split(New String() {"*?*"}, StringSplitOptions.None)
+        intNumTimeControlsUsed(intNumProfiles) = lstTimes.Items.Count
+        strTimeControlX(intNumProfiles) = strTimeControl
+        strBGColor(intNumProfiles) = UIInfo(2)
+        strButtonColor(intNumProfiles) = UIInfo(3)
+        strTextColor(intNumProfiles) = UIInfo(4)
+        strPassBoxColor(intNumProfiles) = UIInfo(5)
+        boolUseSystemDefaults(intNumProfiles) = chkUseSystemColor.Checked
+        strTextCentering(intNumProfiles) = strTextCenteringNow
+        boolCaseSensitive(intNumProfiles) = chkCaseSensitive.Checked
+        intFailAttemptsAllowed(intNumProfiles) = UIInfo(9)
+        intTimeout(intNumProfiles) = UIInfo(10)
+        strFileName(intNumProfiles) = strEXEFilePath
+        strFileNameBackup(intNumProfiles) = strFileBackup
+        strPromptText(intNumProfiles) = txtPromptText.Text
+        strWindowTitle(intNumProfiles) = txtWindowTitle.Text
+
+        Dim profilenumber As String = Str(intNumProfiles).Replace(" ", "")
+        EditRegKey("AEGIS\Profiles", "#", profilenumber)
+        EditRegKey("AEGIS\Profiles", profilenumber + "NumTimeControlsUsed", UIInfo(11))
+        EditRegKey("AEGIS\Profiles", profilenumber + "TimeControl", strTimeControl)
+        EditRegKey("AEGIS\Profiles", profilenumber + "bgcolor", UIInfo(2))
+        EditRegKey("AEGIS\Profiles", profilenumber + "buttoncolor", UIInfo(3))
+        EditRegKey("AEGIS\Profiles", profilenumber + "casesensitive", UIInfo(8))
+        EditRegKey("AEGIS\Profiles", profilenumber + "filename", strEXEFilePath)
+        EditRegKey("AEGIS\Profiles", profilenumber + "filenamebackup", strFileBackup)
+        EditRegKey("AEGIS\Profiles", profilenumber + "passboxcolor", UIInfo(5))
+        EditRegKey("AEGIS\Profiles", profilenumber + "prompttext", txtPromptText.Text)
+        EditRegKey("AEGIS\Profiles", profilenumber + "textcentering", strTextCenteringNow)
+        EditRegKey("AEGIS\Profiles", profilenumber + "textcolor", UIInfo(4))
+        EditRegKey("AEGIS\Profiles", profilenumber + "timeout", UIInfo(10))
+        EditRegKey("AEGIS\Profiles", profilenumber + "FailAttemptsAllowed", UIInfo(9))
+        EditRegKey("AEGIS\Profiles", profilenumber + "usesystemdefaults", UIInfo(6))
+        EditRegKey("AEGIS\Profiles", profilenumber + "windowtitle", txtWindowTitle.Text)
+        cmbProfileList.Items.Add(Str(intNumProfiles) & ". " & strEXEFilePath)
+
+        MsgBox("Success!" + vbNewLine + vbNewLine + "The password and/or numerical code has been put on the program.", vbOKOnly + vbExclamation, "Success!")
+
+        Exit Sub
+Error1:
+        answer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbNewLine & vbNewLine & "Description: " & Err.Description & vbNewLine & vbNewLine & "Source: " & Err.Source & vbNewLine & vbNewLine & "Please report this error and the circumstances involving it via our website at:" & vbNewLine & vbNewLine & "http://www.vendor-site.example/bugreport.html" & vbNewLine & vbNewLine & "and/or contact us by E-Mail at support@vendor-site.example" & vbNewLine & vbNewLine & "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
+        If answer = vbYes Then
+            Exit Sub
+        Else
+            Resume Next
+        End If
+    End Sub
+
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         On Error GoTo Error1
 
