@@ -29,7 +29,8 @@ Public Class Form3
             e.Cancel = False
         Else
             e.Cancel = True
-            Form1.Close()
+            ' Form1 is still in its Load here, where Mono ignores Form1.Close(), so the program ends.
+            End
         End If
     End Sub
 
