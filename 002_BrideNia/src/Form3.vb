@@ -30,7 +30,7 @@ Public Class Form3
         Else
             e.Cancel = True
             ' Form1 is still in its Load here, where Mono ignores Form1.Close(), so the program ends.
-            End
+            Environment.Exit(0)
         End If
     End Sub
 
