@@ -19,9 +19,9 @@ Partial Public Class Form1
             Me.Visible = False
             ConnectToWeb()
             Application.Exit() ' End
-        Else
-            Application.Exit() ' End
         End If
+        ' Application.Exit raises this event again; the exit is already under way then, and calling
+        ' it once more from here would recurse under Mono.
     End Sub
 
     Private Sub ConnectToWeb()
