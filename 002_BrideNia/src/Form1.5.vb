@@ -568,14 +568,15 @@ Error1:
         End If
 
         'User Input Info: no field may be empty, because Button22 drops empty entries
-        strUserInputInfo = String.Join("*?*", New String() {IIf(txtWindowTitle.Text = "", "None", txtWindowTitle.Text), _
+        Dim UIInfo() As String = New String() {IIf(txtWindowTitle.Text = "", "None", txtWindowTitle.Text), _
             IIf(txtPromptText.Text = "", "None", txtPromptText.Text), Str(picBGColor.BackColor.ToArgb).Replace(" ", ""), _
             Str(picButtonColor.BackColor.ToArgb).Replace(" ", ""), Str(picTextColor.BackColor.ToArgb).Replace(" ", ""), _
             Str(PicPassboxColor.BackColor.ToArgb).Replace(" ", ""), IIf(chkUseSystemColor.Checked, "1", "0"), strTextCenteringNow, _
             IIf(chkCaseSensitive.Checked, "1", "0"), Val(txtAttempts.Text).ToString, Val(txtTimeout.Text).ToString, _
             lstTimes.Items.Count.ToString, IIf(strTimeControl = "", "None", strTimeControl), strEXEFilePath, _
             IIf(strFileBackup = "", "None", strFileBackup), intVersion.ToString, _
-            EncryptData(strUserInputNumCode), EncryptData(strUserInputPass)})
+            EncryptData(strUserInputNumCode), EncryptData(strUserInputPass)}
+        strUserInputInfo = String.Join("*?*", UIInfo)
         bytInfo = System.Text.Encoding.ASCII.GetBytes(EncryptData(strUserInputInfo))
 
         bytOriginal = IO.File.ReadAllBytes(strEXEFilePath)
@@ -598,7 +599,6 @@ Error1:
         'Save the profile
         intNumProfiles = intNumProfiles + 1
         ReDim Preserve intNumTimeControlsUsed(intNumProfiles), strBGColor(intNumProfiles), strButtonColor(intNumProfiles), boolCaseSensitive(intNumProfiles), intFailAttemptsAllowed(intNumProfiles), strFileName(intNumProfiles), strFileNameBackup(intNumProfiles), strPassBoxColor(intNumProfiles), strPromptText(intNumProfiles), strTextCentering(intNumProfiles), strTextColor(intNumProfiles), intTimeout(intNumProfiles), boolUseSystemDefaults(intNumProfiles), strWindowTitle(intNumProfiles), strTimeControlX(intNumProfiles)
-        Dim UIInfo() As String = strUserInputInfo.Split(New String() {"*?*"}, StringSplitOptions.None)
         intNumTimeControlsUsed(intNumProfiles) = lstTimes.Items.Count
         strTimeControlX(intNumProfiles) = strTimeControl
         strBGColor(intNumProfiles) = UIInfo(2)
