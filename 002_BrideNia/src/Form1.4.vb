@@ -18,7 +18,7 @@ Partial Public Class Form1
         ' the one that failed.
         On Error GoTo Err_Handler
         Dim intMe As Integer
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' The same chosen path goes to both the add and the remove fields.
         txtEXEFilePath.Text = OpenFileDialog1.FileName

@@ -649,7 +649,7 @@ Error1:
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         On Error GoTo Error1
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtEXEFilePath.Text = OpenFileDialog1.FileName
         txtEXEFilePathRemove.Text = OpenFileDialog1.FileName
         Dim tmpEXEFile As String = txtEXEFilePath.Text

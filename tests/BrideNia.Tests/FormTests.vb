@@ -221,6 +221,18 @@ Public Class FormTests
     End Sub
 
     <Test>
+    Public Sub CancellingTheExeChoiceKeepsBothPaths()
+        Dim frm As Form1 = StartForm1()
+        For Each strHandler As String In New String() {"btnChooseEXE_Click", "Button23_Click"}
+            frm.txtEXEFilePath.Text = "kept.exe"
+            frm.txtEXEFilePathRemove.Text = "kept.exe"
+            Raise(frm, strHandler)
+            Assert.AreEqual("kept.exe", frm.txtEXEFilePath.Text)
+            Assert.AreEqual("kept.exe", frm.txtEXEFilePathRemove.Text)
+        Next
+    End Sub
+
+    <Test>
     Public Sub RemoveRefusesAWrongPassword()
         Dim frm As Form1 = StartForm1()
         Dim strPath As String = NewExe("prog.exe")
