@@ -638,7 +638,7 @@ Err_Handler:
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 
-        Dim strPath As String
+        Dim strPath As String = txtEXEFilePath.Text
 
         Dim myBytes As Byte
         'Open a stream to the file

@@ -233,6 +233,15 @@ Public Class FormTests
     End Sub
 
     <Test>
+    Public Sub ChangeMZClearsTheChosenExesHeader()
+        Dim frm As Form1 = StartForm1()
+        Dim strPath As String = NewExe("prog.exe")
+        frm.txtEXEFilePath.Text = strPath
+        Raise(frm, "Button11_Click")
+        Assert.AreEqual(New Byte() {0, 0, 2}, IO.File.ReadAllBytes(strPath).Take(3).ToArray())
+    End Sub
+
+    <Test>
     Public Sub RemoveRefusesAWrongPassword()
         Dim frm As Form1 = StartForm1()
         Dim strPath As String = NewExe("prog.exe")
