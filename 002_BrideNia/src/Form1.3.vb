@@ -346,12 +346,13 @@ ErroHappens2:
             intTimeout(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "timeout")
             boolUseSystemDefaults(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "usesystemdefaults")
             strWindowTitle(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "windowtitle")
-            ReDim Preserve strTimeControlX(intNumTimeControlsUsed(intTotalProfiles)) 'YEP THIS GOES HERE BC IT NEEDS intNumTimeControlsUsed() ALREADY READ SO WE CAN USE IT AS A LOOP :)
+            ReDim Preserve strTimeControlX(intNumProfiles) 'one slot per profile, as in Form1_Load: its time controls are joined into it, 16 characters each
+            strTimeControlX(intTotalProfiles) = ""
             For intTotalProfiles2 = 1 To intNumTimeControlsUsed(intTotalProfiles)
                 Dim strProfileNameTotalVirgin2 As String = Str(intTotalProfiles2)
                 Dim strProfileNameTotal2 As String = strProfileNameTotalVirgin2.Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
-                strTimeControlX(strProfileNameTotal2) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "TimeControl-" & strProfileNameTotal2)
-                MsgBox(strTimeControlX(intTotalProfiles2), MsgBoxStyle.OkOnly, "time control " & strProfileNameTotal2 & " for " & strProfileNameTotal)
+                strTimeControlX(intTotalProfiles) &= GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "TimeControl-" & strProfileNameTotal2)
+                MsgBox(strTimeControlX(intTotalProfiles), MsgBoxStyle.OkOnly, "time control " & strProfileNameTotal2 & " for " & strProfileNameTotal)
             Next
             MsgBox(strBGColor(intTotalProfiles) & strButtonColor(intTotalProfiles) & _
                    boolCaseSensitive(intTotalProfiles) & intFailAttemptsAllowed(intTotalProfiles) & _

@@ -295,6 +295,20 @@ Public Class FormTests
     End Sub
 
     <Test>
+    Public Sub LoadGlobalProfilesKeepsEachProfilesTimeControls()
+        Dim frm As Form1 = StartForm1()
+        For Each strRule As String In New String() {"09:30AM-05:15PM2", "10:00PM-02:00AM1"}
+            frm.lstTimes.Items.Clear()
+            frm.lstTimes.Items.Add("rule " & strRule)
+            Protect(frm, NewExe(strRule.Replace(":", "") & ".exe"), frm.rbPassPrompt, "abc", "")
+            EditRegKey("AEGIS\Profiles", frm.intNumProfiles & "TimeControl-1", strRule)
+        Next
+        Raise(frm, "LoadGlobalProfiles")
+        Assert.AreEqual("09:30AM-05:15PM2", frm.strTimeControlX(1))
+        Assert.AreEqual("10:00PM-02:00AM1", frm.strTimeControlX(2))
+    End Sub
+
+    <Test>
     Public Sub DeletingAProfileRewritesTheRegistryWithTheRest()
         Dim frm As Form1 = StartForm1()
         Dim strFirst As String = NewExe("first.exe")
