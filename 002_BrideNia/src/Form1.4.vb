@@ -495,8 +495,8 @@ Err_Handler:
                 strEndList(x) = strAddString.Substring(8, 7)
 
                 ' A new rule is rejected when its start or its end falls inside an existing range,
-                ' as IsDayTime judges it.
-                If IsDayTime(strStartList(x), strEndList(x), strTimeStart) = True Or IsDayTime(strStartList(x), strEndList(x), strTimeEnd) = True Then
+                ' or the existing range starts inside the new one, as IsDayTime judges it.
+                If IsDayTime(strStartList(x), strEndList(x), strTimeStart) = True Or IsDayTime(strStartList(x), strEndList(x), strTimeEnd) = True Or IsDayTime(strTimeStart, strTimeEnd, strStartList(x)) = True Then
                     MsgBox("The times you have selected are already in use." & Chr(13) & Chr(13) & _
                              "Please check the list of added times.  You can store as many time operations as you like, as long as they do not overlap.", vbCritical, "Error")
                     Exit Sub
