@@ -288,18 +288,20 @@ Err_Handler:
                 Dim currentTabFont As New Font(tabAEGIS.Font.Name, tabAEGIS.Font.Size, FontStyle.Bold)
                 ' Set top left point of string.
                 e.Graphics.DrawString(tabAEGIS.TabPages(i).Text, currentTabFont, fillBrush, CSng(r.X), CSng(r.Y))
+                currentTabFont.Dispose()
             End If
         Next
-        ' Dispose of the brush.
+        ' Dispose of the brush and the string format.
         fillBrush.Dispose()
+        sf.Dispose()
     End Sub
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        txtBrideNiaword1.Text.ToLower()
-        txtBrideNiaword2.Text.ToLower()
+        txtBrideNiaword1.Text = txtBrideNiaword1.Text.ToLower()
+        txtBrideNiaword2.Text = txtBrideNiaword2.Text.ToLower()
 
-        If (txtBrideNiaword1.Text = txtBrideNiaword2.Text) And (Not txtPassword1.Text = "") Then
+        If (txtBrideNiaword1.Text = txtBrideNiaword2.Text) And (Not txtBrideNiaword1.Text = "") Then
             'the user has passed password check.
             Dim strEncrypt As String = txtBrideNiaword1.Text
             strEncrypt = EncryptData(strEncrypt)
@@ -608,12 +610,11 @@ Err_Handler:
         intStartTime = cmbStartHour.SelectedIndex - 1 + (12 * cmbStartAMPM.SelectedIndex)
         intEndTime = cmbEndHour.SelectedIndex - 1 + (12 * cmbEndAMPM.SelectedIndex)
 
-        ' Reaching 24 resets the index to 0 so the marking stays inside the 24 slots.
+        ' A range that ends before it starts runs past midnight: past 23 the marking goes on from
+        ' slot 0, so it stays inside the 24 slots.
+        If intEndTime < intStartTime Then intEndTime += 24
         For newtime = intStartTime To intEndTime
-            If newtime = 24 Then
-                newtime = 0
-            End If
-            intNewTime(newtime) = 1
+            intNewTime(newtime Mod 24) = 1
         Next
 
     End Sub
