@@ -10,8 +10,8 @@ Public Class Form1
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
 
-        ' Any runtime error moves on to the next statement. A launch that throws reaches Exit Sub
-        ' without any message.
+        ' Any runtime error moves on to the next statement. A launch that throws is reported in a
+        ' message box before Exit Sub.
         On Error Resume Next
         Dim path As String
 
@@ -23,7 +23,7 @@ Public Class Form1
             ' Nothing. So an unreadable value also leads to the prompt instead of a launch
             ' attempt.
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         ' Process.Start with a URL hands it to the shell, so it opens in the
@@ -35,11 +35,12 @@ Public Class Form1
             End If
             ' This is reached only when the stored path names an existing file.
             Diagnostics.Process.Start(path)
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
         ' This is the same prompt as the missing-file case above, shown when the registry value is
         ' absent. Edit both copies together so the two cases read the same.
-        Dim message2 = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -55,7 +56,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path2") = True Then
             path = GetRegKeyValue("ZALDAZO", "path2")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -64,9 +65,10 @@ Public Class Form1
                 Exit Sub
             End If
             Diagnostics.Process.Start(path)
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -82,7 +84,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path3") = True Then
             path = GetRegKeyValue("ZALDAZO", "path3")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -91,9 +93,10 @@ Public Class Form1
                 Exit Sub
             End If
             Diagnostics.Process.Start(path)
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -109,7 +112,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path4") = True Then
             path = GetRegKeyValue("ZALDAZO", "path4")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -118,9 +121,10 @@ Public Class Form1
                 Exit Sub
             End If
             Diagnostics.Process.Start(path)
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -153,7 +157,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Opacity = 1.0
-        Me.Hide()
+        ' Showing the form goes on after Load and would undo a Hide here, so it is hidden after.
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
     End Sub
 
     Private Sub CancelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelToolStripMenuItem.Click
