@@ -23,7 +23,7 @@ Public Class Form1
             ' Nothing. So an unreadable value also leads to the prompt instead of a launch
             ' attempt.
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & vbCr & vbCrLf & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & vbCr & vbCrLf & "You would you like to visit our website now to learn more?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         ' Process.Start with a URL hands it to the shell, so it opens in the
@@ -40,7 +40,7 @@ Public Class Form1
         End If
         ' This is the same prompt as the missing-file case above, shown when the registry value is
         ' absent. Edit both copies together so the two cases read the same.
-        Dim message2 = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & Chr(13) & Chr(13) & Chr(10) & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & Chr(13) & Chr(13) & Chr(10) & "You would you like to visit our website now to learn more?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed the ZALDAZO Security Suite on this system." & vbCr & vbCrLf & "The Security Suite is your comprehensive security solution, providing all the features of password protection, encryption, and file shredding, in one package." & vbCr & vbCrLf & "You would you like to visit our website now to learn more?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -56,7 +56,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path2") = True Then
             path = GetRegKeyValue("ZALDAZO", "path2")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & vbCr & vbCrLf & "This software allows you to add a password prompt to executable files on your computer." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -68,7 +68,7 @@ Public Class Form1
             If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to add a password prompt to executable files on your computer." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Password Protection on this system." & vbCr & vbCrLf & "This software allows you to add a password prompt to executable files on your computer." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -84,7 +84,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path3") = True Then
             path = GetRegKeyValue("ZALDAZO", "path3")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & vbCr & vbCrLf & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -96,7 +96,7 @@ Public Class Form1
             If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO Encryption on this system." & vbCr & vbCrLf & "This software allows you to encrypt and decrypt any file, forcing a key or password to be used before that file can be read." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -112,7 +112,7 @@ Public Class Form1
         If CheckRegKeyExists("ZALDAZO", "path4") = True Then
             path = GetRegKeyValue("ZALDAZO", "path4")
             If IO.File.Exists(path) = False Then
-                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+                Dim message = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & vbCr & vbCrLf & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
                 Select Case message
                     Case vbYes
                         Diagnostics.Process.Start("http://www.suite-downloads.example")
@@ -124,7 +124,7 @@ Public Class Form1
             If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "ZALDAZO Security Suite")
             Exit Sub
         End If
-        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & Chr(13) & Chr(13) & Chr(10) & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & Chr(13) & Chr(13) & Chr(10) & "Would you like to visit our website to explore this and other security options for your PC?", CType(MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MsgBoxStyle), "ZALDAZO Security Suite")
+        Dim message2 = MsgBox("It appears that you have not yet installed ZALDAZO File Shredder on this system." & vbCr & vbCrLf & "This software allows you to destroy any file, preventing it from being recovered by undeletion software.  It also prevents files that have been deleted on your hard from being recovered, to department of defense standards." & vbCr & vbCrLf & "Would you like to visit our website to explore this and other security options for your PC?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "ZALDAZO Security Suite")
         Select Case message2
             Case vbYes
                 Diagnostics.Process.Start("http://www.suite-downloads.example")
