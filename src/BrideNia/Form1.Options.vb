@@ -17,27 +17,25 @@ Partial Public Class Form1
         ' On an error the user chooses whether to stop. Choosing No resumes at the statement after
         ' the one that failed.
         On Error GoTo Err_Handler
-        Dim intMe As Integer
+        Dim intAnswer As Integer
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' The same chosen path goes to both the add and the remove fields.
         txtEXEFilePath.Text = OpenFileDialog1.FileName
         txtEXEFilePathRemove.Text = OpenFileDialog1.FileName
 
-        Dim strtest As String = txtEXEFilePath.Text
-
         Exit Sub
 Err_Handler:
         ' The handler reports the error number, description and source, then asks the user whether
         ' to abort.
-        intMe = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
+        intAnswer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
         "Description: " & Err.Description & vbCr & vbCr & _
         "Source: " & Err.Source & vbCr & vbCr & _
         "Please report this error and the circumstances involving it via our website at:" & vbCr & vbCr & _
         "http://www.apptools.example/bugreport.html" & vbCr & vbCr & _
         "and/or contact us by E-Mail at support@apptools.example" & vbCr & vbCr & _
         "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
-        If intMe = vbYes Then
+        If intAnswer = vbYes Then
             Exit Sub
         Else
             Resume Next
@@ -127,9 +125,9 @@ Err_Handler:
 
     Private Sub txtNumCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumCode.KeyPress
         Dim strOnly As String = "0123456789"
-        ' Asc 8 is Backspace. Letting it through keeps deletion working while every other
-        ' non-digit key is swallowed.
-        If strOnly.IndexOf(e.KeyChar) = -1 AndAlso Not Asc(e.KeyChar) = 8 Then
+        ' Letting Backspace through keeps deletion working while every other non-digit key is
+        ' swallowed.
+        If strOnly.IndexOf(e.KeyChar) = -1 AndAlso Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -138,7 +136,7 @@ Err_Handler:
         ' Space and the double quote are not in the allowed set, so they can never be typed into
         ' the password.
         Dim strOnly As String = "0123456789abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ`~!@#$%^&*()-_=+\|[{]};:',<.>/?"
-        If strOnly.IndexOf(e.KeyChar) = -1 AndAlso Not Asc(e.KeyChar) = 8 Then
+        If strOnly.IndexOf(e.KeyChar) = -1 AndAlso Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -197,7 +195,7 @@ Err_Handler:
     Private Sub btnBackspace_Click(sender As Object, e As EventArgs) Handles btnBackspace.Click
         On Error GoTo Err_Handler
         Dim intStartPosition As Integer
-        Dim intMe As Integer
+        Dim intAnswer As Integer
         If txtNumCode.Text.Length > 0 Then
             ' With the caret at the start, at the end, or with no caret, the last character is
             ' removed instead, since there is nothing before a caret at 0.
@@ -215,14 +213,14 @@ Err_Handler:
         End If
         Exit Sub
 Err_Handler:
-        intMe = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
+        intAnswer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
         "Description: " & Err.Description & vbCr & vbCr & _
         "Source: " & Err.Source & vbCr & vbCr & _
         "Please report this error and the circumstances involving it via our website at:" & vbCr & vbCr & _
         "http://www.apptools.example/bugreport.html" & vbCr & vbCr & _
         "and/or contact us by E-Mail at support@apptools.example" & vbCr & vbCr & _
         "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
-        If intMe = vbYes Then
+        If intAnswer = vbYes Then
             Exit Sub
         Else
             Resume Next
@@ -247,15 +245,15 @@ Err_Handler:
         If boolRegistered = False Then
             If tabAEGIS.SelectedTab Is TabPage4 Then
                 tabAEGIS.SelectTab(1)
-                Dim varMe As Integer = MsgBox("The extra options tab is only available to our registered customers:" & Chr(13) & vbCrLf & _
-                                              " - Case Sensitive passwords" & Chr(13) & _
-                                              " - Customized password prompt windows" & Chr(13) & _
-                                              " - Personalized message and title on your prompt" & Chr(13) & _
-                                              " - Keep others out of AEGIS with a password" & Chr(13) & _
-                                              " - Additional security and anti-cracking options and mechanisms" & Chr(13) & _
-                                              " - & more..." & Chr(13) & vbCrLf & _
+                Dim intPurchaseAnswer As Integer = MsgBox("The extra options tab is only available to our registered customers:" & vbCr & vbCrLf & _
+                                              " - Case Sensitive passwords" & vbCr & _
+                                              " - Customized password prompt windows" & vbCr & _
+                                              " - Personalized message and title on your prompt" & vbCr & _
+                                              " - Keep others out of AEGIS with a password" & vbCr & _
+                                              " - Additional security and anti-cracking options and mechanisms" & vbCr & _
+                                              " - & more..." & vbCr & vbCrLf & _
                                               "Would you like to visit our purchasing page on the web?", vbYesNo + vbInformation, "Important Notice")
-                If varMe = vbYes Then
+                If intPurchaseAnswer = vbYes Then
                     System.Diagnostics.Process.Start(strWebBuy)
                 Else
                     'do nothing
@@ -272,8 +270,6 @@ Err_Handler:
         Dim r As Rectangle
         ' Fill this brush with color.
         Dim fillBrush As New SolidBrush(Color.Black)
-        ' Will hold formatting information.
-        Dim sf As New StringFormat()
         ' Loop through tabs.
         For i As Integer = 0 To tabAEGIS.TabCount - 1
             ' Get tab display rect.
@@ -282,18 +278,17 @@ Err_Handler:
             If i <> tabAEGIS.SelectedIndex Then
                 ' Draw tabs for this tab control.
                 ' Set top left point of string.
-                e.Graphics.DrawString(tabAEGIS.TabPages(i).Text, e.Font, fillBrush, CSng(r.X), CSng(r.Y))
+                e.Graphics.DrawString(tabAEGIS.TabPages(i).Text, e.Font, fillBrush, r.X, r.Y)
             Else
                 'current page
                 Dim currentTabFont As New Font(tabAEGIS.Font.Name, tabAEGIS.Font.Size, FontStyle.Bold)
                 ' Set top left point of string.
-                e.Graphics.DrawString(tabAEGIS.TabPages(i).Text, currentTabFont, fillBrush, CSng(r.X), CSng(r.Y))
+                e.Graphics.DrawString(tabAEGIS.TabPages(i).Text, currentTabFont, fillBrush, r.X, r.Y)
                 currentTabFont.Dispose()
             End If
         Next
-        ' Dispose of the brush and the string format.
+        ' Dispose of the brush.
         fillBrush.Dispose()
-        sf.Dispose()
     End Sub
 
 
@@ -447,7 +442,7 @@ Err_Handler:
             cmbEndMinute.SelectedIndex = 1
         End If
 
-        Dim intMe As Integer
+        Dim intAnswer As Integer
         Dim strAddString As String
         Dim strAddString2 As String
         Dim x As Integer
@@ -459,15 +454,15 @@ Err_Handler:
         ' they never see the overlap error.
         If lstTimes.Items.Count > 0 Then
             If boolRegistered = False Then
-                Dim varMe As Integer = MsgBox("You can add as many time operations as you like, but adding more than one is not possible without first registering this product.  Registering provides:" & Chr(13) & Chr(13) & _
+                Dim intPurchaseAnswer As Integer = MsgBox("You can add as many time operations as you like, but adding more than one is not possible without first registering this product.  Registering provides:" & vbCr & vbCr & _
                                               " - Case Sensitive passwords" & vbCrLf & _
                                               " - Customized password prompt windows" & vbCrLf & _
                                               " - Personalized message and title on your prompt" & vbCrLf & _
                                               " - Keep others out of AEGIS with a password" & vbCrLf & _
                                               " - Additional security and anti-cracking options and mechanisms" & vbCrLf & _
-                                              " - & more..." & Chr(13) & Chr(13) & _
+                                              " - & more..." & vbCr & vbCr & _
                                               "Would you like to visit our purchasing page on the web?", vbYesNo + vbInformation, "Unregistered Users:")
-                If varMe = vbYes Then
+                If intPurchaseAnswer = vbYes Then
                     System.Diagnostics.Process.Start(strWebBuy)
                 Else
                     'do nothing
@@ -499,7 +494,7 @@ Err_Handler:
                 ' A new rule is rejected when its start or its end falls inside an existing range,
                 ' or the existing range starts inside the new one, as IsDayTime judges it.
                 If IsDayTime(strStartList(x), strEndList(x), strTimeStart) = True Or IsDayTime(strStartList(x), strEndList(x), strTimeEnd) = True Or IsDayTime(strTimeStart, strTimeEnd, strStartList(x)) = True Then
-                    MsgBox("The times you have selected are already in use." & Chr(13) & Chr(13) & _
+                    MsgBox("The times you have selected are already in use." & vbCr & vbCr & _
                              "Please check the list of added times.  You can store as many time operations as you like, as long as they do not overlap.", vbCritical, "Error")
                     Exit Sub
                 End If
@@ -513,22 +508,22 @@ Err_Handler:
         ' do not follow the radio button order.
         If rbRunNoPass.Checked = True Then
             strAction = "0"
-            strAddString = strAddString & Chr(13) & Chr(13) & "Run with no password necessary."
+            strAddString = strAddString & vbCr & vbCr & "Run with no password necessary."
         ElseIf rbRunPass.Checked = True Then
             strAction = "2"
-            strAddString = strAddString & Chr(13) & Chr(13) & "Run only after the password is successfully entered."
+            strAddString = strAddString & vbCr & vbCr & "Run only after the password is successfully entered."
         ElseIf rbNoRun.Checked = True Then
             strAction = "1"
-            strAddString = strAddString & Chr(13) & Chr(13) & "Be unable to run at all, with no password check."
+            strAddString = strAddString & vbCr & vbCr & "Be unable to run at all, with no password check."
         End If
         ' The compact form is built before the confirmation dialog because strAddString is
         ' overwritten afterwards with the shorter list text.
         strAddString2 = cmbStartHour.Text & ":" & cmbStartMinute.Text & cmbStartAMPM.Text & "-" & cmbEndHour.Text & ":" & cmbEndMinute.Text & cmbEndAMPM.Text & strAction
 
-        intMe = MsgBox("Do you want to add the following time restriction to the selected program?" & Chr(13) & Chr(13) & strAddString, vbYesNo + vbQuestion, "Add New Time Restraints")
+        intAnswer = MsgBox("Do you want to add the following time restriction to the selected program?" & vbCr & vbCr & strAddString, vbYesNo + vbQuestion, "Add New Time Restraints")
 
 
-        If intMe = vbYes Then
+        If intAnswer = vbYes Then
 
             ' The list shows this shorter description, and the full sentence is used only in the
             ' confirmation dialog.
@@ -549,7 +544,7 @@ Err_Handler:
             ' code must stay last.
             lstTimes.Items.Add(strAddString & "                                                                                                                                                    " & strAddString2)
 
-        ElseIf intMe = vbNo Then
+        ElseIf intAnswer = vbNo Then
 
             Exit Sub
 
@@ -562,14 +557,14 @@ Err_Handler:
 
         Exit Sub
 Err_Handler:
-        intMe = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
+        intAnswer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
         "Description: " & Err.Description & vbCr & vbCr & _
         "Source: " & Err.Source & vbCr & vbCr & _
         "Please report this error and the circumstances involving it via our website at:" & vbCr & vbCr & _
         "http://www.apptools.example/bugreport.html" & vbCr & vbCr & _
         "and/or contact us by E-Mail at support@apptools.example" & vbCr & vbCr & _
         "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
-        If intMe = vbYes Then
+        If intAnswer = vbYes Then
             Exit Sub
         Else
             Resume Next
@@ -641,17 +636,14 @@ Err_Handler:
 
         Dim strPath As String = txtEXEFilePath.Text
 
-        Dim myBytes As Byte
         'Open a stream to the file
         Using myStream As New FileStream(strPath, FileMode.Open)
             'Write the data
             myStream.Position = 0
-            myBytes = 0
-            myStream.WriteByte(myBytes)
+            myStream.WriteByte(0)
 
             myStream.Position = 1
-            myBytes = 0
-            myStream.WriteByte(myBytes)
+            myStream.WriteByte(0)
 
             'Close the stream
             myStream.Close()
@@ -690,15 +682,12 @@ Err_Handler:
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
-        Dim bgcolor As Color = Color.FromArgb(255, 255, 255, 255)
-        bgcolor = Me.BackColor
+        Dim bgcolor As Color = Me.BackColor
         MessageBox.Show(bgcolor.ToString)
 
 
-        Dim red As Color = Color.Black
-
         'transform
-        Me.BackColor = red
+        Me.BackColor = Color.Black
         Delay(5)
         'transform
         Me.BackColor = SystemColors.Control
@@ -707,20 +696,20 @@ Err_Handler:
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         On Error GoTo Err_Handler
         Dim strBrideNiaEncrypt As String
-        Dim intMe As Integer
+        Dim intAnswer As Integer
 
         ' Setting a password on AEGIS itself is limited to registered users. Others are offered
         ' the purchase page and the method leaves.
         If boolRegistered = False Then
-            Dim varMe As Integer = MsgBox("Protecting AEGIS itself with a password is only available to our registered customers, which will unlock all of these features:" & Chr(13) & Chr(13) & _
+            Dim intPurchaseAnswer As Integer = MsgBox("Protecting AEGIS itself with a password is only available to our registered customers, which will unlock all of these features:" & vbCr & vbCr & _
                                               " - Case Sensitive passwords" & vbCrLf & _
                                               " - Customized password prompt windows" & vbCrLf & _
                                               " - Personalized message and title on your prompt" & vbCrLf & _
                                               " - Keep others out of AEGIS with a password" & vbCrLf & _
                                               " - Additional security and anti-cracking options and mechanisms" & vbCrLf & _
-                                              " - & more..." & Chr(13) & Chr(13) & _
+                                              " - & more..." & vbCr & vbCr & _
                                               "Would you like to visit our purchasing page on the web?", vbYesNo + vbInformation, "Unregistered Users:")
-            If varMe = vbYes Then
+            If intPurchaseAnswer = vbYes Then
                 System.Diagnostics.Process.Start(strWebBuy)
             Else
                 'do nothing
@@ -749,14 +738,14 @@ Err_Handler:
 
         Exit Sub
 Err_Handler:
-        intMe = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
+        intAnswer = MsgBox("Error " & Err.Number & " (Line " & Erl() & ")" & vbCr & vbCr & _
         "Description: " & Err.Description & vbCr & vbCr & _
         "Source: " & Err.Source & vbCr & vbCr & _
         "Please report this error and the circumstances involving it via our website at:" & vbCr & vbCr & _
         "http://www.apptools.example/bugreport.html" & vbCr & vbCr & _
         "and/or contact us by E-Mail at support@apptools.example" & vbCr & vbCr & _
         "Would you like to be safe and abort the operation?", vbYesNo, "Error Found. Abort operation?")
-        If intMe = vbYes Then
+        If intAnswer = vbYes Then
             Exit Sub
         Else
             Resume Next
