@@ -4,8 +4,8 @@ Partial Public Class Form1
     Private Sub btnRemoveBrideNia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveBrideNia.Click
         On Error GoTo Error1
         Dim answer As Integer
-        Dim tmpstr2 As String
-        Dim tmpstr1 As String
+        Dim strStoredPassword As String
+        Dim strEncrypt As String
         If boolRegistered = False Then
             Dim Response As Integer
             Response = MsgBox("Protecting AEGIS itself with a password is only available to our registered customers, which will unlock all of these features:" + vbNewLine + vbNewLine + " - Case Sensitive passwords" + vbNewLine + " - Customized password prompt windows" + vbNewLine + " - Personalized message and title on your prompt" + vbNewLine + " - Keep others out of AEGIS with a password" + vbNewLine + " - Additional security and anti-cracking options and mechanisms" + vbNewLine + " - & more..." + vbNewLine + vbNewLine + vbNewLine + "Would you like to visit our purchasing page on the web?", vbInformation + vbYesNo, "Unregistered Users:")
@@ -21,10 +21,9 @@ Partial Public Class Form1
         txtBrideNiaword2.Text = StrConv(txtBrideNiaword2.Text, vbLowerCase)
 
         If txtBrideNiaword1.Text = txtBrideNiaword2.Text And txtBrideNiaword1.Text <> "" Then
-            tmpstr1 = txtBrideNiaword1.Text
-            tmpstr1 = EncryptData(tmpstr1)
-            tmpstr2 = GetRegKeyValue("AEGIS", "Password")
-            If tmpstr1 = tmpstr2 Then
+            strEncrypt = EncryptData(txtBrideNiaword1.Text)
+            strStoredPassword = GetRegKeyValue("AEGIS", "Password")
+            If strEncrypt = strStoredPassword Then
                 EditRegKey("AEGIS", "Password", "")
                 MsgBox("The password has been removed successfully from AEGIS Security Suite.", vbExclamation, "Success")
                 Exit Sub
@@ -64,9 +63,8 @@ Error1:
     Private Sub cmbProfileList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbProfileList.SelectedIndexChanged
         On Error GoTo Error1
         Dim answer As Integer
-        Dim MyColor As Color
-        Dim tmpstr As String
-        Dim tmpstr2 As String
+        Dim strTimeSlot As String
+        Dim strTimeText As String
         Dim q As Integer
 
         If cmbProfileList.SelectedIndex > 0 Then
@@ -75,17 +73,13 @@ Error1:
             txtAttempts.Text = intFailAttemptsAllowed(cmbProfileList.SelectedIndex)
             txtTimeout.Text = intTimeout(cmbProfileList.SelectedIndex)
 
-            MyColor = System.Drawing.Color.FromArgb(Int(strBGColor(cmbProfileList.SelectedIndex)))
-            picBGColor.BackColor = MyColor
+            picBGColor.BackColor = System.Drawing.Color.FromArgb(Int(strBGColor(cmbProfileList.SelectedIndex)))
 
-            MyColor = System.Drawing.Color.FromArgb(Int(strButtonColor(cmbProfileList.SelectedIndex)))
-            picButtonColor.BackColor = MyColor
+            picButtonColor.BackColor = System.Drawing.Color.FromArgb(Int(strButtonColor(cmbProfileList.SelectedIndex)))
 
-            MyColor = System.Drawing.Color.FromArgb(Int(strTextColor(cmbProfileList.SelectedIndex)))
-            picTextColor.BackColor = MyColor
+            picTextColor.BackColor = System.Drawing.Color.FromArgb(Int(strTextColor(cmbProfileList.SelectedIndex)))
 
-            MyColor = System.Drawing.Color.FromArgb(Int(strPassBoxColor(cmbProfileList.SelectedIndex)))
-            PicPassboxColor.BackColor = MyColor
+            PicPassboxColor.BackColor = System.Drawing.Color.FromArgb(Int(strPassBoxColor(cmbProfileList.SelectedIndex)))
 
             chkUseSystemColor.Checked = boolUseSystemDefaults(cmbProfileList.SelectedIndex)
 
@@ -112,20 +106,20 @@ Error1:
                 lstTimes.Items.Clear()
                 For q = 0 To intNumTimeControlsUsed(cmbProfileList.SelectedIndex) - 1
                     If q = 0 Then
-                        tmpstr = strTimeControlX(cmbProfileList.SelectedIndex).Substring(0, 16)
+                        strTimeSlot = strTimeControlX(cmbProfileList.SelectedIndex).Substring(0, 16)
                     Else
-                        tmpstr = strTimeControlX(cmbProfileList.SelectedIndex).Substring(q * 16, 16)
+                        strTimeSlot = strTimeControlX(cmbProfileList.SelectedIndex).Substring(q * 16, 16)
                     End If
-                    tmpstr2 = tmpstr.Substring(0, 5) + " " + tmpstr.Substring(5, 2) + " to " + tmpstr.Substring(8, 5) + " " + tmpstr.Substring(13, 2)
-                    If tmpstr.Substring(tmpstr.Length - 1, 1) = 0 Then
-                        tmpstr2 = tmpstr2 + " - Run w/ no password."
-                    ElseIf tmpstr.Substring(tmpstr.Length - 1, 1) = 2 Then
-                        tmpstr2 = tmpstr2 + " - Run w/ password prompt."
-                    ElseIf tmpstr.Substring(tmpstr.Length - 1, 1) = 1 Then
-                        tmpstr2 = tmpstr2 + " - Do not allow to run."
+                    strTimeText = strTimeSlot.Substring(0, 5) + " " + strTimeSlot.Substring(5, 2) + " to " + strTimeSlot.Substring(8, 5) + " " + strTimeSlot.Substring(13, 2)
+                    If strTimeSlot.Substring(strTimeSlot.Length - 1, 1) = 0 Then
+                        strTimeText = strTimeText + " - Run w/ no password."
+                    ElseIf strTimeSlot.Substring(strTimeSlot.Length - 1, 1) = 2 Then
+                        strTimeText = strTimeText + " - Run w/ password prompt."
+                    ElseIf strTimeSlot.Substring(strTimeSlot.Length - 1, 1) = 1 Then
+                        strTimeText = strTimeText + " - Do not allow to run."
                     End If
-                    tmpstr2 = tmpstr2 + "                                                                                                                                                    " + tmpstr
-                    lstTimes.Items.Add(tmpstr2)
+                    strTimeText = strTimeText + "                                                                                                                                                    " + strTimeSlot
+                    lstTimes.Items.Add(strTimeText)
                 Next
             Else
                 lstTimes.Items.Clear()
@@ -136,17 +130,13 @@ Error1:
             txtAttempts.Text = "3"
             txtTimeout.Text = "3"
 
-            MyColor = System.Drawing.Color.FromName("Control")
-            picBGColor.BackColor = MyColor
+            picBGColor.BackColor = System.Drawing.Color.FromName("Control")
 
-            MyColor = System.Drawing.Color.FromName("Control")
-            picButtonColor.BackColor = MyColor
+            picButtonColor.BackColor = System.Drawing.Color.FromName("Control")
 
-            MyColor = System.Drawing.Color.FromName("Black")
-            picTextColor.BackColor = MyColor
+            picTextColor.BackColor = System.Drawing.Color.FromName("Black")
 
-            MyColor = System.Drawing.Color.FromName("Control")
-            PicPassboxColor.BackColor = MyColor
+            PicPassboxColor.BackColor = System.Drawing.Color.FromName("Control")
 
             chkUseSystemColor.Checked = True
 
@@ -290,11 +280,9 @@ Error1:
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Dim strEXEFilePath As String = Me.txtEXEFilePathRemove.Text
-        Dim strEXEFilePath2 As String
-        Dim draggedFiles As String
+        Dim strHeader As String
         Dim bytReadAll As Byte()
         Dim info As IO.FileInfo
-        Dim infoExe As IO.FileInfo
         Dim intEXEFileLen As Long
         Dim IOS As IO.FileStream
         Dim lngEXEFileLenOrig As Long
@@ -313,8 +301,8 @@ Error1:
         Dim strUserInputInfo As String
         Dim boolProceed As Boolean
         Dim boolPassChecked As Boolean
-        Dim strExeLocForHeader As String
-        Dim strExeLocForHeaderDir As String
+        Dim strStoredPass As String
+        Dim strStoredNumCode As String
         Dim strStartupDir As String
         Dim strTempExeLoc As String
         Dim strUserInputPass As String
@@ -361,9 +349,9 @@ Error1:
         IOS.Close()
 
         'Check for header - JC33
-        draggedFiles = Chr(bytReadAll(lngEXEFileLenOrig - 4)) & Chr(bytReadAll(lngEXEFileLenOrig - 3)) & Chr(bytReadAll(lngEXEFileLenOrig - 2)) & Chr(bytReadAll(lngEXEFileLenOrig - 1))
+        strHeader = Chr(bytReadAll(lngEXEFileLenOrig - 4)) & Chr(bytReadAll(lngEXEFileLenOrig - 3)) & Chr(bytReadAll(lngEXEFileLenOrig - 2)) & Chr(bytReadAll(lngEXEFileLenOrig - 1))
         'Make sure it's protected
-        If draggedFiles <> "JC33" Then
+        If strHeader <> "JC33" Then
             MsgBox("This file does not appear to be protected yet.", vbOKOnly + vbCritical, "Error Notice:")
             Exit Sub
         End If
@@ -402,32 +390,32 @@ Error1:
             strUserInputInfo = strUserInputInfo & fi & vbNewLine
         Next
 
-        strExeLocForHeader = UIInfo(17)
-        strExeLocForHeaderDir = UIInfo(16)
+        strStoredPass = UIInfo(17)
+        strStoredNumCode = UIInfo(16)
 
-        strExeLocForHeader = DecryptData(strExeLocForHeader)
-        strExeLocForHeaderDir = DecryptData(strExeLocForHeaderDir)
+        strStoredPass = DecryptData(strStoredPass)
+        strStoredNumCode = DecryptData(strStoredNumCode)
 
         boolProceed = False
 
         'Validate Password
-        If strExeLocForHeaderDir = "None" And strUserInputNumCode <> "" Then
+        If strStoredNumCode = "None" And strUserInputNumCode <> "" Then
             boolProceed = False
             MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
             Exit Sub
         End If
 
-        If strExeLocForHeader = "None" And strUserInputPass <> "" Then
+        If strStoredPass = "None" And strUserInputPass <> "" Then
             boolProceed = False
             MsgBox("The wrong password or numerical code was entered." + vbNewLine + vbNewLine + "Please check your spelling and try again.", vbOKOnly + vbCritical, "Error Notice:")
             Exit Sub
         End If
 
-        If strExeLocForHeaderDir = "None" And strExeLocForHeader = "None" Then boolProceed = True
+        If strStoredNumCode = "None" And strStoredPass = "None" Then boolProceed = True
 
-        If strExeLocForHeaderDir <> "None" Then
+        If strStoredNumCode <> "None" Then
             'Check if User Input is same
-            If LCase(strUserInputNumCode) = LCase(strExeLocForHeaderDir) Then
+            If LCase(strUserInputNumCode) = LCase(strStoredNumCode) Then
                 boolProceed = True
             Else
                 boolProceed = False
@@ -436,9 +424,9 @@ Error1:
             End If
         End If
 
-        If strExeLocForHeader <> "None" Then
+        If strStoredPass <> "None" Then
             'Check if User Input is same
-            If LCase(strExeLocForHeader) = LCase(strUserInputPass) Then
+            If LCase(strStoredPass) = LCase(strUserInputPass) Then
                 boolProceed = True
             Else
                 boolProceed = False
@@ -454,7 +442,6 @@ Error1:
 
         boolPassChecked = True
 
-        strEXEFilePath2 = Application.ExecutablePath
         strStartupDir = Application.StartupPath
         If strStartupDir.Substring(strStartupDir.Length - 1, 1) <> "\" Then strStartupDir = strStartupDir & "\"
         strTempExeLoc = strStartupDir & "temppassremove.exe"
@@ -464,7 +451,6 @@ Error1:
             IO.File.Delete(strTempExeLoc)
         End If
 
-        infoExe = New IO.FileInfo(strEXEFilePath2)
         IOS = info.OpenRead()
         lngEXEFileLenOrig = IOS.Length
         ReDim bytReadAll(0 To (intEXEFileLen - 1))
@@ -652,7 +638,6 @@ Error1:
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtEXEFilePath.Text = OpenFileDialog1.FileName
         txtEXEFilePathRemove.Text = OpenFileDialog1.FileName
-        Dim tmpEXEFile As String = txtEXEFilePath.Text
 
         Exit Sub
 Error1:
