@@ -24,7 +24,7 @@ Public Class Form3
         End If
     End Sub
 
-    Private Sub FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If boolCloseAllowed = True Then
             e.Cancel = False
         Else
