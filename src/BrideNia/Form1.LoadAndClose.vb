@@ -175,8 +175,7 @@ Partial Public Class Form1
         ReDim strTimeInfo(0)
 
         For intTotalProfiles = 1 To intNumProfiles
-            Dim strProfileNameTotalVirgin As String = Str(intTotalProfiles)
-            Dim strProfileNameTotal As String = strProfileNameTotalVirgin.Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
+            Dim strProfileNameTotal As String = Str(intTotalProfiles).Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
             intNumTimeControlsUsed(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "NumTimeControlsUsed")
             strTimeControlX(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "TimeControl")
             strBGColor(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "bgcolor")
@@ -330,8 +329,7 @@ ErroHappens2:
         intNumProfiles = Int(GetRegKeyValue("AEGIS\Profiles", "#"))
         ReDim Preserve intNumTimeControlsUsed(intNumProfiles), strBGColor(intNumProfiles), strButtonColor(intNumProfiles), boolCaseSensitive(intNumProfiles), intFailAttemptsAllowed(intNumProfiles), strFileName(intNumProfiles), strFileNameBackup(intNumProfiles), strPassBoxColor(intNumProfiles), strPromptText(intNumProfiles), strTextCentering(intNumProfiles), strTextColor(intNumProfiles), intTimeout(intNumProfiles), boolUseSystemDefaults(intNumProfiles), strWindowTitle(intNumProfiles) 'Redim all the arrays here :)
         For intTotalProfiles = 1 To intNumProfiles
-            Dim strProfileNameTotalVirgin As String = Str(intTotalProfiles)
-            Dim strProfileNameTotal As String = strProfileNameTotalVirgin.Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
+            Dim strProfileNameTotal As String = Str(intTotalProfiles).Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
             intNumTimeControlsUsed(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "NumTimeControlsUsed")
             strBGColor(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "bgcolor")
             strButtonColor(intTotalProfiles) = GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "buttoncolor")
@@ -349,8 +347,7 @@ ErroHappens2:
             ReDim Preserve strTimeControlX(intNumProfiles) 'one slot per profile, as in Form1_Load: its time controls are joined into it, 16 characters each
             strTimeControlX(intTotalProfiles) = ""
             For intTotalProfiles2 = 1 To intNumTimeControlsUsed(intTotalProfiles)
-                Dim strProfileNameTotalVirgin2 As String = Str(intTotalProfiles2)
-                Dim strProfileNameTotal2 As String = strProfileNameTotalVirgin2.Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
+                Dim strProfileNameTotal2 As String = Str(intTotalProfiles2).Replace(" ", "") 'basically white space is not allowed in keys, so we need to remove it
                 strTimeControlX(intTotalProfiles) &= GetRegKeyValue("AEGIS\Profiles", strProfileNameTotal & "TimeControl-" & strProfileNameTotal2)
                 MsgBox(strTimeControlX(intTotalProfiles), MsgBoxStyle.OkOnly, "time control " & strProfileNameTotal2 & " for " & strProfileNameTotal)
             Next
