@@ -457,7 +457,7 @@ On Error GoTo ErrHandler
             Exit Sub
         End If
 
-        Dim K, I, m, n, o, p, q As Integer
+        Dim K, I, m, n, p As Integer
         ' The temp arrays have upper bound intNumProfiles - 1. That is one less than the profile
         ' arrays, which must reach index intNumProfiles for the last profile. The slot dropped is
         ' the one the deletion frees.
@@ -597,18 +597,12 @@ On Error GoTo ErrHandler
         txtAttempts.Text = "3"
         txtTimeout.Text = "3"
 
-        Dim tempcol As System.Drawing.Color
-
         ' Control is the system color for control faces. Together with chkUseSystemColor set
         ' below, the pickers show system colors, with black text.
-        tempcol = System.Drawing.Color.FromName("Control")
-        picBGColor.BackColor = tempcol
-        tempcol = System.Drawing.Color.FromName("Control")
-        picButtonColor.BackColor = tempcol
-        tempcol = System.Drawing.Color.FromName("Black")
-        picTextColor.BackColor = tempcol
-        tempcol = System.Drawing.Color.FromName("Control")
-        PicPassboxColor.BackColor = tempcol
+        picBGColor.BackColor = System.Drawing.Color.FromName("Control")
+        picButtonColor.BackColor = System.Drawing.Color.FromName("Control")
+        picTextColor.BackColor = System.Drawing.Color.FromName("Black")
+        PicPassboxColor.BackColor = System.Drawing.Color.FromName("Control")
         chkUseSystemColor.Checked = True
 
         txtWindowTitle.Text = "AEGIS Security Prompt"
@@ -663,8 +657,6 @@ On Error GoTo ErrHandler
             CreateNewRegKey("AEGIS\Profiles", profilenumber + "textcentering", strTextCentering(p).Replace(" ", ""))
 
             CreateNewRegKey("AEGIS\Profiles", profilenumber + "textcolor", strTextColor(p).Replace(" ", ""))
-
-            CreateNewRegKey("AEGIS\Profiles", profilenumber + "timeout", Str(intTimeout(p)).Replace(" ", ""))
 
             CreateNewRegKey("AEGIS\Profiles", profilenumber + "timeout", Str(intTimeout(p)).Replace(" ", ""))
 
