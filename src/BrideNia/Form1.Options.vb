@@ -298,8 +298,7 @@ Err_Handler:
 
         If (txtBrideNiaword1.Text = txtBrideNiaword2.Text) And (Not txtBrideNiaword1.Text = "") Then
             'the user has passed password check.
-            Dim strEncrypt As String = txtBrideNiaword1.Text
-            strEncrypt = EncryptData(strEncrypt)
+            Dim strEncrypt As String = EncryptData(txtBrideNiaword1.Text)
 
             EditRegKey("AEGIS", "Password", strEncrypt)
             MsgBox("Your password has been added or updated.  Next time you run this software, you will be given a password prompt.", vbExclamation, "Success")
@@ -726,8 +725,7 @@ Err_Handler:
         ' Both entries must match and be non-empty. Otherwise nothing is written to the registry.
         If (txtBrideNiaword1.Text = txtBrideNiaword2.Text) And (Not txtBrideNiaword1.Text = "") Then
             'the user has passed password check.
-            strBrideNiaEncrypt = txtBrideNiaword1.Text
-            strBrideNiaEncrypt = EncryptData(strBrideNiaEncrypt)
+            strBrideNiaEncrypt = EncryptData(txtBrideNiaword1.Text)
 
             ' Only the encrypted form is written, under the "Password" value of the AEGIS key.
             EditRegKey("AEGIS", "Password", strBrideNiaEncrypt)
